@@ -3,6 +3,7 @@ Imports System.Windows.Forms
 Public Class FTPServerURL
     Private Sub FTPServerURL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UrlTBx.Text = My.Settings.ftpURL
+        LMServiceTBx.Text = My.Settings.LMService
         DataIniDateTimePicker.Value = My.Settings.dataInicial
         ' The setting is a string. The NumericUpDown throws if the value falls outside its Minimum
         ' and Maximum (default 0 to 100).

@@ -103,6 +103,7 @@ Public Class FolderSelectionDlg
                     GetNewCodes.ListBox2.Items.Add("")
                 End If
             End If
+            GetNewCodes.configChanged = True
             ' The dialog closes only on OK. Cancelling the browser leaves it open.
             Me.Close()
         End If
