@@ -1,5 +1,3 @@
-Imports System.Configuration
-
 Public Class GetNewCodes
     Public configPass As String
     Public ftpURL As String

@@ -1,7 +1,3 @@
-Imports System.Xml.Linq
-Imports Xunit
-Imports GetNewCodes
-
 Public Class ConfiguracaoTests
     Inherits FormTestBase
 

@@ -1,9 +1,3 @@
-Imports System.Configuration
-Imports System.Globalization
-Imports System.IO
-Imports System.Windows.Forms
-Imports Xunit
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Module Programa

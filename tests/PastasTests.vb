@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-Imports GetNewCodes
-
 Public Class PastasTests
     Inherits FormTestBase
 
