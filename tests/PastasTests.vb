@@ -68,4 +68,26 @@ Public Class PastasTests
         Assert.Equal({"C:\ProgramData\3D Systems\LicFiles\CimatronE\2025", "/dados/a"}, main.ListBox1.Items.Cast(Of String)())
         Assert.Equal({"", ""}, main.ListBox2.Items.Cast(Of String)())
     End Sub
+    <Fact>
+    Public Sub BrowseAddsTheChosenFolderAndMarksTheChange()
+        Dim main = Arranque()
+        Dim pasta = Path.GetTempPath().TrimEnd("/"c)
+        main.ListBox1.Items(0) = pasta
+        main.ListBox1.SelectedIndex = 0
+        main.AddFolderBtn.PerformClick()
+        ' The folder browser is modal: a timer presses its OK once it is open, on the folder selected above.
+        Dim relogio As New Timer With {.Interval = 200}
+        AddHandler relogio.Tick, Sub()
+                                     relogio.Stop()
+                                     Application.OpenForms.Cast(Of Form)().Last().AcceptButton.PerformClick()
+                                 End Sub
+        relogio.Start()
+        Forms.FolderSelectionDlg.SearchBtn.PerformClick()
+
+        Assert.Equal({pasta, pasta}, main.ListBox1.Items.Cast(Of String)())
+        Assert.Equal({"", ""}, main.ListBox2.Items.Cast(Of String)())
+        Assert.True(main.configChanged)
+        Assert.False(Aberto(Of FolderSelectionDlg)())
+    End Sub
+
 End Class
