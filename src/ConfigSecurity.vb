@@ -1,5 +1,5 @@
 Public Class ConfigSecurity
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles EntrarButton.Click
+    Private Sub EntrarButton_Click(sender As Object, e As EventArgs) Handles EntrarButton.Click
 
         If (My.Settings.configPass.Equals("")) Then
             FTPServerURL.Show()
