@@ -5,9 +5,7 @@ Public Class ConfigSecurity
             FTPServerURL.Show()
             Me.Close()
         Else
-            Dim key As String = GetNewCodes.configPass
-
-            If key.Equals(passwordEncryptSHA(SenhaTextBox.Text)) Then
+            If GetNewCodes.configPass.Equals(passwordEncryptSHA(SenhaTextBox.Text)) Then
 
                 FTPServerURL.Show()
                 Me.Close()
