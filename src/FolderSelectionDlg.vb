@@ -1,4 +1,3 @@
-Imports System.Collections.ObjectModel
 Imports System.IO
 
 ''' <summary>
@@ -18,13 +17,6 @@ Public Class FolderSelectionDlg
     End Sub
 
     Private Sub FolderSelectionDlg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Get a collection of DriveInfo objects
-        ' for this computer.
-
-        Dim driveCollec As ReadOnlyCollection(Of DriveInfo) =
-            My.Computer.FileSystem.Drives
-
-        Dim driveName As String = String.Empty
         ' A SelectedIndex of -1 means no selection, so the text box stays empty.
         If GetNewCodes.ListBox1.SelectedIndex > -1 Then
             FolderTBx.Text = GetNewCodes.ListBox1.Items(GetNewCodes.ListBox1.SelectedIndex)
