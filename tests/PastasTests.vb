@@ -68,6 +68,7 @@ Public Class PastasTests
         Assert.Equal({"C:\ProgramData\3D Systems\LicFiles\CimatronE\2025", "/dados/a"}, main.ListBox1.Items.Cast(Of String)())
         Assert.Equal({"", ""}, main.ListBox2.Items.Cast(Of String)())
     End Sub
+
     <Fact>
     Public Sub BrowseAddsTheChosenFolderAndMarksTheChange()
         Dim main = Arranque()
@@ -89,5 +90,4 @@ Public Class PastasTests
         Assert.True(main.configChanged)
         Assert.False(Aberto(Of FolderSelectionDlg)())
     End Sub
-
 End Class
